@@ -327,4 +327,24 @@ Partial Public Class EXPORTS
 
     End Enum
 
+    ''' <summary>
+    ''' Opens channel iChannelNum of the device named pszDescription, previewing into the window
+    ''' hPreviewWindow, and gives back its handle in pDevice for the calls below.
+    ''' </summary>
+    Public Declare Function QCAP_CREATE Lib "QCAP.dll" (pszDescription As String,
+                                                        iChannelNum As UInt32,
+                                                        hPreviewWindow As UInt32,
+                                                        ByRef pDevice As UInt32,
+                                                        bFlag1 As UInt32,
+                                                        bFlag2 As UInt32) As ResultOfFunction
+
+    Public Declare Function QCAP_SET_VIDEO_STANDARD Lib "QCAP.dll" (pDevice As UInt32,
+                                                                    nVideoStandard As VideoStandardTypeEnum) As ResultOfFunction
+
+    Public Declare Function QCAP_RUN Lib "QCAP.dll" (pDevice As UInt32) As ResultOfFunction
+
+    Public Declare Function QCAP_STOP Lib "QCAP.dll" (pDevice As UInt32) As ResultOfFunction
+
+    Public Declare Function QCAP_DESTROY Lib "QCAP.dll" (pDevice As UInt32) As ResultOfFunction
+
 End Class
