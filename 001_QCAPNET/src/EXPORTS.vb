@@ -118,7 +118,7 @@ Partial Public Class EXPORTS
     Public Enum RecordLevelEnum As UInteger
 
         ''' <summary>
-        ''' Each value is the name's digits read as a number: LEVEL_31 is &amp;H1F = 31 and LEVEL_4
+        ''' Each value is the level times ten: LEVEL_31 (level 3.1) is &amp;H1F = 31 and LEVEL_4
         ''' is &amp;H28 = 40. LEVEL_1B is 9, so it sorts below LEVEL_1 even though it is listed
         ''' after it.
         ''' </summary>
