@@ -35,7 +35,7 @@ Partial Public Class Form1
 
         For dwIndex = 0 To 0
 
-            EXPORTS.QCAP_SET_VIDEO_STANDARD(m_pDevices(dwIndex), 16)
+            EXPORTS.QCAP_SET_VIDEO_STANDARD(m_pDevices(dwIndex), EXPORTS.VideoStandardTypeEnum.QCAP_STANDARD_TYPE_PAL_B)
 
             EXPORTS.QCAP_RUN(m_pDevices(dwIndex))
         Next
@@ -49,7 +49,7 @@ Partial Public Class Form1
         For dwIndex = 0 To 0
             ' A zero handle means no device was created, so only nonzero handles are stopped and
             ' destroyed, and each is stopped before it is destroyed.
-            If m_pDevices(dwIndex) <> CType(0, UInteger) Then
+            If m_pDevices(dwIndex) <> 0 Then
                 EXPORTS.QCAP_STOP(m_pDevices(dwIndex))
                 EXPORTS.QCAP_DESTROY(m_pDevices(dwIndex))
             End If
